@@ -1,0 +1,56 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HelpInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegisterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lbltime As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewItemToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents MonthCalendar1 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents MonthCalendar2 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents MonthCalendar3 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents IdDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents TitleDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DescriptionDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents StatusDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents SourceDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents CostToBuyDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents SoldForDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ListingFeesDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PostageDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DatelistedDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DatesoldDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents CommentDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents SoldToAddressDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ImageDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F1DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F2DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F3DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F4DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F5DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F6DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F7DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents F8DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+End Class
