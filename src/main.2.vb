@@ -227,6 +227,36 @@ Partial Public Class main
         SaveData()
     End Sub
 
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Me.ListingsTableAdapter.Fill(Me.InventoryDataSet.Listings)
+        Catch ex As Exception
+            MsgBox("An error has occured please contact support www.support-desk.example and report : " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes every added, edited and deleted listing to the database. On an error the edits stay
+    ''' in the dataset, so a later Save can write them.
+    ''' </summary>
+    Private Sub SaveData()
+        Try
+            Me.Validate()
+            Me.ListingsBindingSource.EndEdit()
+            Me.ListingsTableAdapter.Update(Me.InventoryDataSet.Listings)
+        Catch ex As Exception
+            MsgBox("An error has occured please contact support www.support-desk.example and report : " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub DeleteCurrent()
+        Try
+            Me.ListingsBindingSource.RemoveCurrent()
+        Catch ex As Exception
+            MsgBox("An error has occured please contact support www.support-desk.example and report : " & ex.Message)
+        End Try
+    End Sub
+
     Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         CopyDGtoClipboard(DataGridView1)
     End Sub

@@ -1,6 +1,52 @@
 Partial Class main
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.InventoryDataSet = New Global.braleNex.inventoryDataset
+        Me.ListingsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ListingsTableAdapter = New Global.braleNex.inventoryDatasetTableAdapters.ListingsTableAdapter
+        CType(Me.InventoryDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ListingsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'InventoryDataSet
+        '
+        Me.InventoryDataSet.DataSetName = "inventoryDataset"
+        Me.InventoryDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ListingsBindingSource
+        '
+        Me.ListingsBindingSource.DataMember = "Listings"
+        Me.ListingsBindingSource.DataSource = Me.InventoryDataSet
+        '
+        'main
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1024, 700)
+        Me.Name = "main"
+        Me.Text = "braleNex"
+        CType(Me.InventoryDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ListingsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
