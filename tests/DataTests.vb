@@ -11,15 +11,15 @@ Public Class DataTests
         row.Title = "Teapot"
         data.Listings.AddListingsRow(row)
         adapter.Update(data.Listings)
-        Assert.Equal({"Teapot"}, TestData.StoredTitles())
+        Assert.Equal({"Teapot:"}, TestData.StoredListings())
 
         row.Title = "Blue teapot"
         adapter.Update(data.Listings)
-        Assert.Equal({"Blue teapot"}, TestData.StoredTitles())
+        Assert.Equal({"Blue teapot:"}, TestData.StoredListings())
 
         row.Delete()
         adapter.Update(data.Listings)
-        Assert.Empty(TestData.StoredTitles())
+        Assert.Empty(TestData.StoredListings())
     End Sub
 
 End Class

@@ -15,4 +15,39 @@ Public Class DialogTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub HelpInformationOpensTheHelpDialog()
+        TestData.Reset()
+        Ui.WithMain(Sub(form)
+                        Dim opened As Form = Nothing
+                        Ui.OnNextDialog(Sub(dialog)
+                                            opened = dialog
+                                            DirectCast(dialog, help).OK_Button.PerformClick()
+                                        End Sub)
+                        form.HelpInformationToolStripMenuItem.PerformClick()
+                        Assert.IsType(Of help)(opened)
+                        Assert.False(opened.Visible)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegisterOpensRegWhoseButtonOpensTheShopPage()
+        TestData.Reset()
+        Ui.WithMain(Sub(form)
+                        Dim opened As New List(Of Form)
+                        Ui.OnNextDialog(Sub(reg)
+                                            opened.Add(reg)
+                                            Ui.OnNextDialog(Sub(shop)
+                                                                opened.Add(shop)
+                                                                DirectCast(shop, register).OK_Button.PerformClick()
+                                                            End Sub)
+                                            DirectCast(reg, REG).Button1.PerformClick()
+                                            DirectCast(reg, REG).OK_Button.PerformClick()
+                                        End Sub)
+                        form.RegisterToolStripMenuItem.PerformClick()
+                        Assert.Equal({GetType(REG), GetType(register)}, opened.Select(Function(dialog) dialog.GetType()))
+                        Assert.False(opened(0).Visible)
+                    End Sub)
+    End Sub
+
 End Class

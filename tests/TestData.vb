@@ -41,13 +41,13 @@ Friend Module TestData
     End Sub
 
     ''' <summary>
-    ''' The titles of the listings in the database, oldest first.
+    ''' The listings in the database, oldest first, as Reset takes them ("Teapot:Bought").
     ''' </summary>
-    Public Function StoredTitles() As String()
+    Public Function StoredListings() As String()
         Dim data As New Global.braleNex.inventoryDataset
         Dim adapter As New Global.braleNex.inventoryDatasetTableAdapters.ListingsTableAdapter
         adapter.Fill(data.Listings)
-        Return data.Listings.Cast(Of Global.braleNex.inventoryDataset.ListingsRow).Select(Function(row) row.Title).ToArray()
+        Return data.Listings.Cast(Of Global.braleNex.inventoryDataset.ListingsRow).Select(Function(row) row("Title").ToString & ":" & row("Status").ToString).ToArray()
     End Function
 
     Public Function PdfsPrinted() As String()

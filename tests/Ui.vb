@@ -9,6 +9,8 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
     Private Host As Control
+    Private Answered As New List(Of Form)
+    Private Waiting As New List(Of System.Windows.Forms.Timer)
 
     Public Sub Run(ByVal body As Action)
         If Host Is Nothing Then
@@ -32,6 +34,8 @@ Friend Module Ui
                                                Catch ex As Exception
                                                    failure = ex
                                                End Try
+                                               Waiting.ForEach(Sub(poll) poll.Dispose())
+                                               Waiting.Clear()
                                                done.Set()
                                            End Sub))
         If Not done.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test's code did not finish; a dialog may still be open")
@@ -44,26 +48,72 @@ Friend Module Ui
     ''' </summary>
     Public Sub OnNextDialog(ByVal answer As Action(Of Form))
         Dim poll As New System.Windows.Forms.Timer With {.Interval = 100}
+        Waiting.Add(poll)
         AddHandler poll.Tick, Sub()
-                                  For Each open As Form In Application.OpenForms
-                                      If open.Modal AndAlso open.Visible Then
-                                          poll.Dispose()
-                                          answer(open)
-                                          Exit For
-                                      End If
-                                  Next
+                                  Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(open) open.Modal AndAlso open.Visible AndAlso Not Answered.Contains(open))
+                                  If dialog IsNot Nothing Then
+                                      poll.Dispose()
+                                      Waiting.Remove(poll)
+                                      Answered.Add(dialog)
+                                      answer(dialog)
+                                  End If
                               End Sub
         poll.Start()
     End Sub
 
     ''' <summary>
-    ''' The text of a dialog and of every control on it, as a message box shows it.
+    ''' The text of a dialog and of every control on it; Mono's message box draws its message
+    ''' from a field of its own.
     ''' </summary>
     Public Function TextOf(ByVal dialog As Control) As String
         Dim text As String = dialog.Text
+        For Each field As Reflection.FieldInfo In dialog.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            If field.FieldType Is GetType(String) Then text &= vbLf & CStr(field.GetValue(dialog))
+        Next
         For Each child As Control In dialog.Controls
             text &= vbLf & TextOf(child)
         Next
         Return text
     End Function
+
+    ''' <summary>
+    ''' Types text into a field as the user does, with the focus in it.
+    ''' </summary>
+    Public Sub Type(ByVal field As Control, ByVal text As String)
+        field.Focus()
+        field.Text = text
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a button as the mouse does: focus moves to it first, which validates the field
+    ''' that had it and so writes that field to its listing.
+    ''' </summary>
+    Public Sub Click(ByVal button As Button)
+        button.Focus()
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The control on a dialog, at any depth, whose text is text.
+    ''' </summary>
+    Public Function Find(ByVal parent As Control, ByVal text As String) As Control
+        For Each child As Control In parent.Controls
+            Dim found As Control = If(child.Text = text, child, Find(child, text))
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Shows a new main window, loaded from the database, for the test.
+    ''' </summary>
+    Public Sub WithMain(ByVal test As Action(Of main))
+        Run(Sub()
+                Using form As New main
+                    form.Show()
+                    Application.DoEvents()
+                    test(form)
+                End Using
+            End Sub)
+    End Sub
 End Module
