@@ -463,7 +463,7 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, PreferencesToolStripMenuItem.Click
         Try
             Dim PrintHandler As PrintHandler = New PrintHandler
             PrintHandler.PageSetupDialog(True)
@@ -509,10 +509,12 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub NewItemToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewItemToolStripMenuItem1.Click
+    Private Sub NewItemToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewItemToolStripMenuItem1.Click, NewItemToolStripMenuItem.Click
         ' The new row becomes the current item of the binding source, so the bound fields edit it
         ' until it is saved.
         Me.ListingsBindingSource.AddNew()
+        ' Mono's BindingSource stays where it was after AddNew, so move to the new row.
+        Me.ListingsBindingSource.Position = Me.ListingsBindingSource.Count - 1
     End Sub
 
     Private Sub DeleteItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteItemToolStripMenuItem.Click
@@ -605,5 +607,78 @@ Partial Public Class main
         MonthCalendar1.Visible = False
     End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        DeleteCurrent()
+    End Sub
+
+    ''' <summary>
+    ''' The chosen file's path is written to the current listing's image field, and PictureBox1
+    ''' shows the file.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Try
+            If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                TextBox12.Text = OpenFileDialog1.FileName
+                TextBox12.DataBindings("Text").WriteValue()
+                PictureBox1.ImageLocation = OpenFileDialog1.FileName
+            End If
+        Catch ex As Exception
+            MsgBox("An error has occured please contact support www.support-desk.example and report : " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        ExportToExcel(InventoryDataSet.Listings)
+    End Sub
+
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        Try
+            ' An empty box shows every listing, those without a barcode too.
+            If ToolStripTextBox1.Text = "" Then
+                Me.ListingsBindingSource.Filter = ""
+            Else
+                Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
+                                    InventoryDataSet.Listings.BarcodeIDColumn.ColumnName, ToolStripTextBox1.Text)
+            End If
+        Catch ex As Exception
+            MsgBox("An error has occured please contact support www.support-desk.example and report : " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
+        WebBrowser1.Navigate(ToolStripTextBox2.Text)
+    End Sub
+
+    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
+        WebBrowser1.GoBack()
+    End Sub
+
+    Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
+        WebBrowser1.GoForward()
+    End Sub
+
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+        WebBrowser1.Refresh()
+    End Sub
+
+    Private Sub MyAuctionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyAuctionToolStripMenuItem.Click
+        WebBrowser1.Navigate("http://my.ebay.co.uk/")
+    End Sub
+
+    Private Sub MyPostageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyPostageToolStripMenuItem.Click
+        WebBrowser1.Navigate("http://www.royalmail.com/")
+    End Sub
+
+    Private Sub MyMoneyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyMoneyToolStripMenuItem.Click
+        WebBrowser1.Navigate("https://www.paypal.com/")
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(My.Application.Info.Title & " version " & My.Application.Info.Version.ToString)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        lbltime.Text = Now.ToLongTimeString
+    End Sub
 
 End Class

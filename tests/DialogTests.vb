@@ -50,4 +50,18 @@ Public Class DialogTests
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AboutNamesTheProgramAndItsVersion()
+        TestData.Reset()
+        Ui.WithMain(Sub(form)
+                        Dim message As String = Nothing
+                        Ui.OnNextDialog(Sub(box)
+                                            message = Ui.TextOf(box)
+                                            box.Close()
+                                        End Sub)
+                        form.AboutToolStripMenuItem.PerformClick()
+                        Assert.Contains("braleNex version " & GetType(main).Assembly.GetName().Version.ToString, message)
+                    End Sub)
+    End Sub
+
 End Class

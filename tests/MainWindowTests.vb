@@ -24,17 +24,17 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub NewItemIsSavedWithTheGridAndFieldEdits()
-        TestData.Reset()
+        TestData.Reset("Lamp")
         Ui.WithMain(Sub(form)
                         form.NewItemToolStripMenuItem1.PerformClick()
-                        form.DataGridView1.Rows(0).Cells("Status").Value = "Bought"
+                        form.DataGridView1.Rows(1).Cells("Status").Value = "Bought"
                         Ui.Type(form.TextBox3, "Teapot")
                         Ui.Click(form.Button5)
-                        Assert.Equal({"Teapot:Bought"}, TestData.StoredListings())
+                        Assert.Equal({"Lamp:", "Teapot:Bought"}, TestData.StoredListings())
 
                         Ui.Type(form.TextBox3, "Blue teapot")
                         Ui.Click(form.Button5)
-                        Assert.Equal({"Blue teapot:Bought"}, TestData.StoredListings())
+                        Assert.Equal({"Lamp:", "Blue teapot:Bought"}, TestData.StoredListings())
                     End Sub)
     End Sub
 
@@ -147,6 +147,92 @@ Public Class MainWindowTests
             Threading.Thread.Sleep(100)
         Loop
         Assert.True(IO.File.Exists(calc & ".ran"))
+    End Sub
+
+    <Fact>
+    Public Sub FileNewItemAddsAListing()
+        TestData.Reset("Teapot")
+        Ui.WithMain(Sub(form)
+                        form.NewItemToolStripMenuItem.PerformClick()
+                        Assert.Equal(2, form.ListingsBindingSource.Count)
+                        Assert.Equal(1, form.ListingsBindingSource.Position)
+                        Assert.Equal("", form.TextBox3.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteButtonRemovesTheListingOnSave()
+        TestData.Reset("Teapot", "Lamp")
+        Ui.WithMain(Sub(form)
+                        form.ListingsBindingSource.Position = 1
+                        Ui.Click(form.Button3)
+                        Ui.Click(form.Button5)
+                    End Sub)
+        Assert.Equal({"Teapot:"}, TestData.StoredListings())
+    End Sub
+
+    <Fact>
+    Public Sub ImageButtonPutsTheChosenFileInTheListingAndShowsIt()
+        TestData.Reset("Teapot")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "braleNex-" & Guid.NewGuid.ToString("N") & ".png")
+        Using picture As New Bitmap(8, 8)
+            picture.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Ui.WithMain(Sub(form)
+                        form.OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(file)
+                        form.OpenFileDialog1.FileName = IO.Path.GetFileName(file)
+                        Ui.OnNextDialog(Sub(dialog) DirectCast(Ui.Find(dialog, "Open"), Button).PerformClick())
+                        form.Button2.PerformClick()
+
+                        Assert.Equal(file, DirectCast(form.ListingsBindingSource.Current, DataRowView)("image"))
+                        Assert.Equal(file, form.TextBox12.Text)
+                        Dim deadline As Date = Now.AddSeconds(5)
+                        Do While (form.PictureBox1.Image Is Nothing OrElse form.PictureBox1.Image.Width <> 8) AndAlso Now < deadline
+                            Application.DoEvents()
+                        Loop
+                        Assert.Equal(New Size(8, 8), form.PictureBox1.Image.Size)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportToExcelPutsTheListingsOnTheClipboardAsTabSeparatedText()
+        TestData.Reset("Teapot:Bought:B100")
+        Ui.WithMain(Sub(form)
+                        form.ToolStripButton3.PerformClick()
+                        Dim lines As String() = Clipboard.GetText().Split({vbCrLf}, StringSplitOptions.None)
+                        Assert.Equal({"Listings", ""}, lines.Take(2))
+                        Assert.StartsWith("id" & vbTab & "BarcodeID" & vbTab & "eBayId" & vbTab & "Title" & vbTab, lines(2))
+                        Assert.StartsWith("1" & vbTab & "B100" & vbTab & vbTab & "Teapot" & vbTab & vbTab & "Bought" & vbTab, lines(3))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FindShowsTheListingsWithTheBarcodeAndAnEmptyBoxShowsAll()
+        TestData.Reset("Teapot:Bought:B100", "Lamp:Bought:C200", "Vase")
+        Ui.WithMain(Sub(form)
+                        form.ToolStripTextBox1.Text = "B1"
+                        form.ToolStripButton5.PerformClick()
+                        Assert.Equal({"Teapot"}, GridTitles(form))
+
+                        form.ToolStripTextBox1.Text = ""
+                        form.ToolStripButton5.PerformClick()
+                        Assert.Equal({"Teapot", "Lamp", "Vase"}, GridTitles(form))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClockShowsTheTimeOfDay()
+        TestData.Reset()
+        Ui.WithMain(Sub(form)
+                        Dim first As String = form.lbltime.Text
+                        Dim deadline As Date = Now.AddSeconds(5)
+                        Do While form.lbltime.Text = first AndAlso Now < deadline
+                            Application.DoEvents()
+                            Threading.Thread.Sleep(50)
+                        Loop
+                        Assert.NotEqual(first, form.lbltime.Text)
+                        Assert.True(Math.Abs((CDate(form.lbltime.Text) - Now).TotalSeconds Mod 86400) < 5)
+                    End Sub)
     End Sub
 
 End Class

@@ -11,6 +11,7 @@ Friend Module Ui
     Private Host As Control
     Private Answered As New List(Of Form)
     Private Waiting As New List(Of System.Windows.Forms.Timer)
+    Private AnswerFailure As Exception
 
     Public Sub Run(ByVal body As Action)
         If Host Is Nothing Then
@@ -27,6 +28,7 @@ Friend Module Ui
             ready.WaitOne()
         End If
         Dim failure As Exception = Nothing
+        AnswerFailure = Nothing
         Dim done As New ManualResetEvent(False)
         Host.BeginInvoke(New MethodInvoker(Sub()
                                                Try
@@ -39,12 +41,13 @@ Friend Module Ui
                                                done.Set()
                                            End Sub))
         If Not done.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test's code did not finish; a dialog may still be open")
+        failure = If(AnswerFailure, failure)
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     ''' <summary>
     ''' Hands the next modal dialog that opens to answer, which closes it. Call it before the code
-    ''' that opens the dialog.
+    ''' that opens the dialog. Should answer fail, the dialog is closed and Run throws that failure.
     ''' </summary>
     Public Sub OnNextDialog(ByVal answer As Action(Of Form))
         Dim poll As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -55,7 +58,12 @@ Friend Module Ui
                                       poll.Dispose()
                                       Waiting.Remove(poll)
                                       Answered.Add(dialog)
-                                      answer(dialog)
+                                      Try
+                                          answer(dialog)
+                                      Catch ex As Exception
+                                          AnswerFailure = ex
+                                          dialog.Close()
+                                      End Try
                                   End If
                               End Sub
         poll.Start()
