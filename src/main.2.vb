@@ -3,7 +3,8 @@ Partial Public Class main
 
     ''' <summary>
     ''' Exactly one of the nine status items is checked at a time. Adding a status means updating
-    ''' the Checked lines in every one of these handlers.
+    ''' the Checked lines in every one of these handlers. Each filter starts from the first listing:
+    ''' Mono's CurrencyManager fails on a filter that leaves the current position past the end.
     ''' </summary>
     Private Sub AllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllToolStripMenuItem.Click
         AllToolStripMenuItem.Checked = True
@@ -31,6 +32,7 @@ Partial Public Class main
         ReturnedToolStripMenuItem.Checked = False
         ClosedToolStripMenuItem.Checked = False
         Try
+            Me.ListingsBindingSource.MoveFirst()
             ' LIKE with % on both sides is a substring match, so a row passes when its status
             ' merely contains "Bought". The filter becomes "<status column> like '%Bought%'",
             ' using the column name from the typed dataset.
@@ -52,6 +54,7 @@ Partial Public Class main
         ReturnedToolStripMenuItem.Checked = False
         ClosedToolStripMenuItem.Checked = False
         Try
+            Me.ListingsBindingSource.MoveFirst()
             Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
                                      InventoryDataSet.Listings.StatusColumn.ColumnName, "Holding")
         Catch ex As Exception
@@ -70,6 +73,7 @@ Partial Public Class main
         ReturnedToolStripMenuItem.Checked = False
         ClosedToolStripMenuItem.Checked = False
         Try
+            Me.ListingsBindingSource.MoveFirst()
             ' The text must match the stored status spelling, including the space, or no rows
             ' pass.
             Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
@@ -91,6 +95,7 @@ Partial Public Class main
         ClosedToolStripMenuItem.Checked = False
 
         Try
+            Me.ListingsBindingSource.MoveFirst()
             ' The status text has spaces and hyphens around the words. A stored value spelled
             ' differently will not match.
             Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
@@ -112,6 +117,7 @@ Partial Public Class main
         ClosedToolStripMenuItem.Checked = False
 
         Try
+            Me.ListingsBindingSource.MoveFirst()
             Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
                                     InventoryDataSet.Listings.StatusColumn.ColumnName, "Paid - Awaiting Postage")
         Catch ex As Exception
@@ -131,6 +137,7 @@ Partial Public Class main
         ClosedToolStripMenuItem.Checked = False
 
         Try
+            Me.ListingsBindingSource.MoveFirst()
             Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
                                     InventoryDataSet.Listings.StatusColumn.ColumnName, "Posted - Awaiting Feedback")
         Catch ex As Exception
@@ -150,6 +157,7 @@ Partial Public Class main
         ClosedToolStripMenuItem.Checked = False
 
         Try
+            Me.ListingsBindingSource.MoveFirst()
             Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
                                     InventoryDataSet.Listings.StatusColumn.ColumnName, "Returned")
         Catch ex As Exception
@@ -169,6 +177,7 @@ Partial Public Class main
         ClosedToolStripMenuItem.Checked = True
 
         Try
+            Me.ListingsBindingSource.MoveFirst()
             ' Any status containing "Closed" passes too, not only one that equals it.
             Me.ListingsBindingSource.Filter = String.Format("{0} like '%{1}%'", _
                                     InventoryDataSet.Listings.StatusColumn.ColumnName, "Closed")
@@ -633,6 +642,7 @@ Partial Public Class main
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Try
+            Me.ListingsBindingSource.MoveFirst()
             ' An empty box shows every listing, those without a barcode too.
             If ToolStripTextBox1.Text = "" Then
                 Me.ListingsBindingSource.Filter = ""

@@ -925,6 +925,7 @@ Partial Class main
         Me.PictureBox1.TabIndex = 42
         Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox1.TabStop = False
+        Me.PictureBox1.WaitOnLoad = True
         '
         'Button5
         '

@@ -10,10 +10,11 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub StatusFilterShowsOneStatusThenAll()
-        TestData.Reset("Teapot:Bought", "Lamp:Holding", "Vase:Sold - Awaiting Payment")
+        TestData.Reset("Teapot:Sold - Awaiting Payment", "Lamp:Holding", "Vase:Bought")
         Ui.WithMain(Sub(form)
+                        form.ListingsBindingSource.Position = 2
                         form.SoldAwaitingPaymentToolStripMenuItem.PerformClick()
-                        Assert.Equal({"Vase"}, GridTitles(form))
+                        Assert.Equal({"Teapot"}, GridTitles(form))
                         Assert.Equal({"Sold - Awaiting Payment"}, CheckedStatuses(form))
 
                         form.AllToolStripMenuItem.PerformClick()
@@ -172,25 +173,44 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub ImageButtonPutsTheChosenFileInTheListingAndShowsIt()
-        TestData.Reset("Teapot")
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "braleNex-" & Guid.NewGuid.ToString("N") & ".png")
+    Public Sub EachListingShowsItsPictureAndImageButtonSetsOneThatSaves()
+        ' A folder of its own: Mono's file dialog can deadlock when closed while it still makes
+        ' thumbnails of many pictures.
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "braleNex-" & Guid.NewGuid.ToString("N"))).FullName
+        Dim file As String = IO.Path.Combine(folder, "picture.png")
         Using picture As New Bitmap(8, 8)
             picture.Save(file, Imaging.ImageFormat.Png)
         End Using
+        TestData.Reset("Teapot:Bought:B100", "Lamp:Bought:C200:" & file, "Vase:Bought:D300:" & file, "Jug")
         Ui.WithMain(Sub(form)
-                        form.OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(file)
-                        form.OpenFileDialog1.FileName = IO.Path.GetFileName(file)
-                        Ui.OnNextDialog(Sub(dialog) DirectCast(Ui.Find(dialog, "Open"), Button).PerformClick())
-                        form.Button2.PerformClick()
-
-                        Assert.Equal(file, DirectCast(form.ListingsBindingSource.Current, DataRowView)("image"))
-                        Assert.Equal(file, form.TextBox12.Text)
-                        Dim deadline As Date = Now.AddSeconds(5)
-                        Do While (form.PictureBox1.Image Is Nothing OrElse form.PictureBox1.Image.Width <> 8) AndAlso Now < deadline
-                            Application.DoEvents()
-                        Loop
+                        ' Moving from one listing with a picture to another, as a click on the grid does.
+                        form.ListingsBindingSource.Position = 1
                         Assert.Equal(New Size(8, 8), form.PictureBox1.Image.Size)
+                        form.ListingsBindingSource.Position = 2
+                        Assert.Equal(New Size(8, 8), form.PictureBox1.Image.Size)
+
+                        form.ListingsBindingSource.Position = 3
+                        form.OpenFileDialog1.InitialDirectory = folder
+                        form.OpenFileDialog1.FileName = IO.Path.GetFileName(file)
+                        Ui.OnNextDialog(Sub(dialog)
+                                            Dim deadline As Date = Now.AddSeconds(1)
+                                            Do While Now < deadline
+                                                Application.DoEvents()
+                                            Loop
+                                            DirectCast(Ui.Find(dialog, "Open"), Button).PerformClick()
+                                        End Sub)
+                        form.Button2.PerformClick()
+                        Assert.Equal(file, form.TextBox12.Text)
+                        Assert.Equal(New Size(8, 8), form.PictureBox1.Image.Size)
+                        Ui.Click(form.Button5)
+                        Dim stored As New Global.braleNex.inventoryDataset
+                        form.ListingsTableAdapter.Fill(stored.Listings)
+                        Assert.Equal(file, stored.Listings(3).image)
+
+                        ' Find from the last listing, past the end of what it finds.
+                        form.ToolStripTextBox1.Text = "B1"
+                        form.ToolStripButton5.PerformClick()
+                        Assert.Equal({"Teapot"}, GridTitles(form))
                     End Sub)
     End Sub
 

@@ -9,7 +9,7 @@ Friend Module TestData
 
     ''' <summary>
     ''' Empties the test database's Listings table, making the database first, and adds a listing
-    ''' for each title, with its status after a colon ("Teapot:Bought").
+    ''' for each title, with its status, barcode and image after colons ("Teapot:Bought:B100:/tmp/a.png").
     ''' </summary>
     Public Sub Reset(ByVal ParamArray listings As String())
         If Not Created Then
@@ -25,8 +25,8 @@ Friend Module TestData
         Execute(Global.braleNex.My.MySettings.Default.ListingsConnectionString, "TRUNCATE TABLE Listings")
         For Each listing As String In listings
             Dim parts As String() = listing.Split(":"c)
-            Execute(Global.braleNex.My.MySettings.Default.ListingsConnectionString, "INSERT INTO Listings (Title, Status, BarcodeID) VALUES (@p0, @p1, @p2)",
-                    parts(0), If(parts.Length > 1, parts(1), Nothing), If(parts.Length > 2, parts(2), Nothing))
+            Execute(Global.braleNex.My.MySettings.Default.ListingsConnectionString, "INSERT INTO Listings (Title, Status, BarcodeID, image) VALUES (@p0, @p1, @p2, @p3)",
+                    parts(0), If(parts.Length > 1, parts(1), Nothing), If(parts.Length > 2, parts(2), Nothing), If(parts.Length > 3, parts(3), Nothing))
         Next
     End Sub
 
