@@ -488,6 +488,7 @@ Partial Public Class main
     Private Sub HelpInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpInformationToolStripMenuItem.Click
         Dim mainhelp As New help
         mainhelp.ShowDialog()
+        mainhelp.Dispose()
     End Sub
 
     Private Sub RegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem.Click

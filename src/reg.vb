@@ -18,6 +18,7 @@ Public Class REG
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim sd As New register
         sd.ShowDialog()
+        sd.Dispose()
 
     End Sub
 
