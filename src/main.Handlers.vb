@@ -492,7 +492,6 @@ Partial Public Class main
     End Sub
 
     Private Sub RegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegisterToolStripMenuItem.Click
-        Dim reg1 As New REG
         REG.ShowDialog()
     End Sub
 
